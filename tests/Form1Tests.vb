@@ -21,6 +21,9 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ' The example of Form1.vb: 140 syllables, 100 words and 5 sentences read at 13 years.
+    Private Shared ReadOnly Example As String = New String("n"c, 140) & New String("m"c, 100) & "....."
+
     ' Raises KeyPress through Control.OnKeyPress, as Windows Forms does for a typed character.
     Private Shared Sub Type(form As Form1, keys As String)
         Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -54,11 +57,10 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    ' The example of Form1.vb: 140 syllables, 100 words and 5 sentences read at 13 years.
     <Fact>
     Public Sub PeriodShowsReadingAgeOfTheExample()
         Using form = Start()
-            Type(form, New String("n"c, 140) & New String("m"c, 100) & ".....")
+            Type(form, Example)
             Assert.Equal(" 13 years", form.Label4.Text)
         End Using
     End Sub
@@ -88,7 +90,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub PeriodAfterCScoresOnlyWhatFollows()
         Using form = Start()
-            Type(form, "nnnnnmmmmm.C" & New String("n"c, 140) & New String("m"c, 100) & ".....")
+            Type(form, "nnnnnmmmmm.C" & Example)
             Assert.Equal(" 13 years", form.Label4.Text)
         End Using
     End Sub
