@@ -33,7 +33,11 @@ Public Class Form1
             System.Media.SystemSounds.Exclamation.Play()
             ' STOPKEY is raised before y is taken, so y is never zero at the next division.
             STOPKEY = STOPKEY + 1
-            ' MKEY must be above zero before "." because the quotient is stored in a Decimal.
+            ' With no M since the last C there is no age to work out: the quotients are stored in
+            ' Decimals, which can't hold a division by zero, so the label keeps what it shows.
+            If MKEY = 0 Then
+                Exit Sub
+            End If
             ' Example: NKEY 140, MKEY 100, STOPKEY 5 gives x 140, y 5, z about 8.014, and the age
             ' " 13 years".
             x = (NKEY / MKEY) * 100

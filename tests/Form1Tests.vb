@@ -65,6 +65,15 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    ' With no words there is no age to work out: "." must not divide by zero, and the age stays 0.
+    <Fact>
+    Public Sub PeriodBeforeAnyWordLeavesTheAge()
+        Using form = Start()
+            Type(form, ".")
+            Assert.Equal("0", form.Label4.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CClearsAllCounters()
         Using form = Start()
