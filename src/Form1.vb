@@ -6,7 +6,6 @@ Public Class Form1
     Dim MKEY As Integer = 0
     Dim STOPKEY As Integer = 0
     Dim x, y, z As Decimal
-    Dim a, b As Integer
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
 
@@ -46,8 +45,6 @@ Public Class Form1
             If y < 3.6 Then
                 z = 0.3375503 + ((-5.64683) * y) + (1.518573 * y * y)
             End If
-            a = x
-            b = y
             ReadAge = " 20 years or more"
             ' Each later test overrides the earlier ones, so the youngest band that passes wins;
             ' keep the bands ordered from oldest to youngest.
